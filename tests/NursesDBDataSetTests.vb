@@ -10,22 +10,30 @@ Public Class NursesDBDataSetTests
     Public Sub PatientRegisterKeepsItsRules()
         Dim data As New NursesDBDataSet()
         AddPatient(data.AddNewPatient, "P-1")
-        AddPatient(data.AddNewPatient, "P-2").FullName = "Bola Ade"
+        Dim row = data.AddNewPatient.NewAddNewPatientRow()
+        row.CardNumber = "P-2"
+        row.FullName = "Bola Ade"
+        row.StateofOrigin = "Oyo"
+        row.Sex = "Male"
+        row.Religion = "Muslim"
+        row.MaritalStatus = "Married"
+        row.Occupation = "Trader"
+        row.HomeAddress = "3 Ring Road"
+        row._Date = Admitted
+        row.Dateof_Diagnosis = "2026-12-01"
+        data.AddNewPatient.AddAddNewPatientRow(row)
         Assert.Equal("Ada Obi", data.AddNewPatient.FindByCardNumber("P-1").FullName)
-        Assert.Equal("Bola Ade", data.AddNewPatient.FindByCardNumber("P-2").FullName)
+        Assert.Same(row, data.AddNewPatient.FindByCardNumber("P-2"))
         Assert.Null(data.AddNewPatient.FindByCardNumber("P-3"))
+        Assert.True(row.IsTelephoneNoNull())
+        Assert.Throws(Of StrongTypingException)(Function() row.TelephoneNo)
+        Assert.False(data.AddNewPatient.FindByCardNumber("P-1").IsEmailAddressNull())
 
         Assert.Throws(Of ConstraintException)(Function() AddPatient(data.AddNewPatient, "P-1"))
         Dim incomplete = data.AddNewPatient.NewAddNewPatientRow()
         incomplete.CardNumber = "P-4"
         Assert.Throws(Of NoNullAllowedException)(Sub() data.AddNewPatient.AddAddNewPatientRow(incomplete))
-        Assert.Throws(Of ArgumentException)(Sub() data.AddNewPatient.FindByCardNumber("P-1").Sex = "Unknown!")
-
-        Dim row = data.AddNewPatient.FindByCardNumber("P-2")
-        row.SetTelephoneNoNull()
-        Assert.True(row.IsTelephoneNoNull())
-        Assert.Throws(Of StrongTypingException)(Function() row.TelephoneNo)
-        Assert.False(row.IsEmailAddressNull())
+        Assert.Throws(Of ArgumentException)(Sub() row.Sex = "Unknown!")
 
         data.AddNewPatient.RemoveAddNewPatientRow(row)
         Assert.Null(data.AddNewPatient.FindByCardNumber("P-2"))

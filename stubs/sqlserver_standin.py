@@ -178,8 +178,8 @@ class Database:
         results = []
         with self.lock:
             for statement in statements(sql):
-                words = statement.split(None, 1)
-                command = COMMANDS.get(words[0].upper(), 0) if words else 0
+                verb = statement.split(None, 1)[0].upper()  # a statement holds at least its semicolon
+                command = COMMANDS.get(verb, 0)
                 try:
                     cursor = self.connection.execute(statement, values)
                     if cursor.description:
@@ -188,7 +188,7 @@ class Database:
                     else:
                         results.append((command, None, None, max(cursor.rowcount, 0)))
                 except sqlite3.Error as error:
-                    raise self.sql_error(str(error), words[0].upper()) from error
+                    raise self.sql_error(str(error), verb) from error
         return results
 
     def sql_error(self, text, verb):
@@ -284,7 +284,7 @@ class Session(socketserver.BaseRequestHandler):
             elif kind in (0x01, 0x03):
                 self.send(self.run(database, kind, payload))
             else:
-                self.send(token(0xAA, self.error_body(SqlError(4002, 16, "The stand-in takes no TDS message of type %d." % kind)))
+                self.send(self.error_token(SqlError(4002, 16, "The stand-in takes no TDS message of type %d." % kind))
                           + done(0xFD, DONE_ERROR))
 
     def receive(self):
@@ -343,9 +343,9 @@ class Session(socketserver.BaseRequestHandler):
                 + done(0xFD, 0))
 
     @staticmethod
-    def error_body(error):
-        return (struct.pack("<iBB", error.number, 1, error.klass) + us_varchar(error.message)
-                + b_varchar("standin") + b_varchar("") + struct.pack("<i", 1))
+    def error_token(error):
+        return token(0xAA, struct.pack("<iBB", error.number, 1, error.klass) + us_varchar(error.message)
+                     + b_varchar("standin") + b_varchar("") + struct.pack("<i", 1))
 
     def run(self, database, kind, payload):
         is_rpc = kind == 0x03
@@ -357,7 +357,7 @@ class Session(socketserver.BaseRequestHandler):
                 sql, values = payload[skip_all_headers(payload):].decode("utf-16-le"), {}
             results = database.execute(sql, values)
         except SqlError as error:
-            return token(0xAA, self.error_body(error)) + done(0xFE if is_rpc else 0xFD, DONE_ERROR)
+            return self.error_token(error) + done(0xFE if is_rpc else 0xFD, DONE_ERROR)
         out = b""
         for number, (command, names, rows, count) in enumerate(results, 1):
             if names is not None:

@@ -4,7 +4,7 @@
 It speaks as much of TDS 7.4 as System.Data.SqlClient needs for the NursesDB TableAdapters
 (PRELOGIN without TLS, LOGIN7, SQL batches and RPC sp_executesql) and runs the SQL text it is
 sent on SQLite. The database file is attached as the schema dbo, so [dbo].[Table] and dbo.Table
-name the same tables as Table; a new file gets 008_WindowsApplication1/src/NursesDB.sql.
+name the same tables as Table; a new file gets WindowsApplication1/NursesDB.sql.
 
 Usage: python3 stubs/sqlserver_standin.py PORT DATABASE_FILE
 It listens on 127.0.0.1:PORT and prints one line once it does.
@@ -18,7 +18,7 @@ import struct
 import sys
 import threading
 
-SCHEMA = os.path.join(os.path.dirname(os.path.abspath(__file__)), "..", "008_WindowsApplication1", "src", "NursesDB.sql")
+SCHEMA = os.path.join(os.path.dirname(os.path.abspath(__file__)), "..", "WindowsApplication1", "NursesDB.sql")
 COLLATION = bytes([0x09, 0x04, 0xD0, 0x00, 0x34])  # SQL_Latin1_General_CP1_CI_AS
 CODEPAGE = "cp1252"
 PACKET_SIZE = 4096
